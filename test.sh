@@ -1,0 +1,7 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and its tests, then runs every test under Mono in a virtual X display.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build tests/DropShiperTool.Tests -nologo -v q
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+xvfb-run -a -s "-screen 0 1400x900x24" mono "$runner" tests/DropShiperTool.Tests/bin/Debug/net48/DropShiperTool.Tests.dll -noshadow
