@@ -3,5 +3,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/DropShiperTool.Tests -nologo -v q
+# The stand-in page engine for Mono's WebBrowser (stubs/MonoWebKit).
+export MONO_BROWSER_ENGINE=webkit MONO_PATH="$PWD/stubs/MonoWebKit/bin/Debug/net48"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 xvfb-run -a -s "-screen 0 1400x900x24" mono "$runner" tests/DropShiperTool.Tests/bin/Debug/net48/DropShiperTool.Tests.dll -noshadow
