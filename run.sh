@@ -1,8 +1,13 @@
 #!/usr/bin/env bash
-# Starts DropShiperTool under Mono on the current display, with the stand-in page engine.
+# Starts DropShiperTool under Mono on the current display, with the stand-ins of stubs/: the page
+# engine for its WebBrowser controls, and the maker's server on a free local port as its http proxy.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build src -nologo -v q
-dotnet build stubs/MonoWebKit -nologo -v q
-export MONO_BROWSER_ENGINE=webkit MONO_PATH="$PWD/stubs/MonoWebKit/bin/Debug/net48"
+for project in src stubs/MonoWebKit stubs/MakerServer; do dotnet build "$project" -nologo -v q; done
+port=$(python3 -c 'import socket; s = socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')
+mono stubs/MakerServer/bin/Debug/net48/MakerServer.exe "$port" stubs/site "${POST_LOG:-contact-posts.log}" &
+server=$!
+trap 'kill $server 2>/dev/null' EXIT
+until (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; do sleep 0.2; done
+export MONO_BROWSER_ENGINE=webkit MONO_PATH="$PWD/stubs/MonoWebKit/bin/Debug/net48" http_proxy="http://127.0.0.1:$port/"
 mono src/bin/Debug/net48/DropShiperTool.exe

@@ -39,6 +39,10 @@ Namespace Mono.WebKit
 
         Public Function Load(handle As IntPtr, width As Integer, height As Integer) As Boolean
             Host = handle
+            ' A control left undisposed at exit would call Shutdown from its finalizer, when Mono can
+            ' no longer reach a remoting proxy; this engine holds nothing that needs it.
+            Dim control = System.Windows.Forms.Control.FromHandle(handle)
+            If control IsNot Nothing Then GC.SuppressFinalize(control)
             Return True
         End Function
 

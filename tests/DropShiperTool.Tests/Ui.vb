@@ -44,6 +44,15 @@ Friend Module Ui
         Return Not e.Handled
     End Function
 
+    ''' <summary>Keeps the window alive until the condition holds, for ten seconds at most.</summary>
+    Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = DateTime.Now.AddSeconds(10)
+        While Not condition() AndAlso DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
     ''' <summary>Runs the action, closing each message box it opens; returns their texts.</summary>
     Function ClosingMessages(action As Action) As List(Of String)
         Dim texts As New List(Of String)
