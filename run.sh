@@ -4,7 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 for project in src stubs/MonoWebKit stubs/MakerServer; do dotnet build "$project" -nologo -v q; done
-port=$(python3 -c 'import socket; s = socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')
+port=$((20000 + RANDOM % 40000))
+while (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; do port=$((20000 + RANDOM % 40000)); done
 mono stubs/MakerServer/bin/Debug/net48/MakerServer.exe "$port" stubs/site "${POST_LOG:-contact-posts.log}" &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT

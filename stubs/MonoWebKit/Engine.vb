@@ -6,6 +6,7 @@
 ' page's text inside the control. It runs no scripts and lays nothing out.
 Imports System.Collections.Specialized
 Imports System.Net
+Imports System.Reflection
 Imports System.Runtime.Remoting.Proxies
 Imports System.Threading
 Imports System.Windows.Forms
@@ -61,8 +62,18 @@ Namespace Mono.WebKit
             End Get
         End Property
 
+        ''' <summary>
+        ''' The control calls this when it is shown. Mono's control makes its window in its
+        ''' constructor, before it has a parent, and one that starts hidden on a form keeps a window of
+        ''' its own at the top level, where its page would show nowhere: it is put into its parent here.
+        ''' </summary>
         Public Sub Activate()
+            Dim control = System.Windows.Forms.Control.FromHandle(Host)
+            If control?.Parent IsNot Nothing Then SetParent.Invoke(Nothing, {Host, control.Parent.Handle})
         End Sub
+        Private Shared ReadOnly SetParent As MethodInfo = GetType(System.Windows.Forms.Control).Assembly.
+            GetType("System.Windows.Forms.XplatUI").GetMethod("SetParent", BindingFlags.Static Or BindingFlags.NonPublic)
+
         Public Sub Deactivate()
         End Sub
         Public Sub FocusIn(focus As FocusOption)
