@@ -407,7 +407,8 @@ Public Class frmMain
     ''' <summary>
     ''' Only absolute http and https addresses are opened; anything else returns without a message.
     ''' This also covers ad targets read from the remote ad list. A named browser that fails to
-    ''' start falls back to the default handler.
+    ''' start falls back to the default handler, and a default handler that fails (as under Mono on
+    ''' Linux) to the freedesktop opener xdg-open.
     ''' </summary>
     Private Sub NavigateWebURL(ByVal URL As String, Optional ByVal browser As String = "default")
         Dim target As Uri = Nothing
@@ -422,7 +423,11 @@ Public Class frmMain
                 System.Diagnostics.Process.Start(URL)
             End Try
         Else
-            System.Diagnostics.Process.Start(URL)
+            Try
+                System.Diagnostics.Process.Start(URL)
+            Catch ex As Exception
+                System.Diagnostics.Process.Start("xdg-open", URL)
+            End Try
         End If
     End Sub
     Private Sub lnkCalranix_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkCalranix.LinkClicked

@@ -33,6 +33,10 @@ Friend Module Ui
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
+    Sub ClickLink(link As LinkLabel)
+        Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+    End Sub
+
     Sub PressEnter(box As Control)
         Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
