@@ -47,9 +47,6 @@ Namespace Mono.WebKit
             Return True
         End Function
 
-        Public ReadOnly Property Initialized As Boolean = True
-        Public Property Offline As Boolean
-
         Public ReadOnly Property Document As IDocument
             Get
                 Return Current?.Face
@@ -90,10 +87,6 @@ Namespace Mono.WebKit
         End Sub
 
         Public Sub Go(url As String)
-            Open(url, Nothing)
-        End Sub
-
-        Public Sub Go(url As String, flags As LoadFlags)
             Open(url, Nothing)
         End Sub
 
