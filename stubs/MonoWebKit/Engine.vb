@@ -44,6 +44,9 @@ Namespace Mono.WebKit
             ' no longer reach a remoting proxy; this engine holds nothing that needs it.
             Dim control = System.Windows.Forms.Control.FromHandle(handle)
             If control IsNot Nothing Then GC.SuppressFinalize(control)
+            ' For the same reason, once the process exits, the finalizers of forms that the window still
+            ' owns must not lay the control out again: that would resize it through the proxy.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() System.Windows.Forms.Control.FromHandle(Host)?.Parent?.SuspendLayout()
             Return True
         End Function
 
