@@ -177,9 +177,7 @@ Public Class frmMain
     Dim SapakSearch As String = ""
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Me.Cursor = Cursors.WaitCursor
-        ' IsNullOrEmpty lets a query of only spaces through, and the sites get a query made only
-        ' of separators.
-        If String.IsNullOrEmpty(txtSearch.Text) Then
+        If String.IsNullOrWhiteSpace(txtSearch.Text) Then
             MsgBox("Please type your search", vbCritical, "Error")
             txtSearch.Focus()
             Me.Cursor = Cursors.Default
@@ -226,20 +224,19 @@ Public Class frmMain
         Chipus = txtSearch.Text
         ' Each site needs its own space encoding. "%2B" becomes '+' once the outer redirect
         ' decodes it. "%2520" becomes "%20" after one decode, which fits the nested u= and ulp=
-        ' parameters.
-        Chipus = Chipus.Replace(" ", "%2B")
-        ' Trim runs after Replace, so leading and trailing spaces are already separators and stay
-        ' in the query.
+        ' parameters. The rest of the keyword is escaped the same way, so '&', '#', '%' and '?'
+        ' stay part of it. Trim runs first, so leading and trailing spaces add no separators.
         Chipus = Chipus.Trim
+        Chipus = Uri.EscapeDataString(System.Net.WebUtility.UrlEncode(Chipus))
         ChipusMinus = txtSearch.Text
-        ChipusMinus = ChipusMinus.Replace(" ", "-")
         ChipusMinus = ChipusMinus.Trim
+        ChipusMinus = Uri.EscapeDataString(ChipusMinus.Replace(" ", "-"))
         ChipusAmazon = txtSearch.Text
-        ChipusAmazon = ChipusAmazon.Replace(" ", "+")
         ChipusAmazon = ChipusAmazon.Trim
+        ChipusAmazon = System.Net.WebUtility.UrlEncode(ChipusAmazon)
         ChipusWalMart = txtSearch.Text
-        ChipusWalMart = ChipusWalMart.Replace(" ", "%2520")
         ChipusWalMart = ChipusWalMart.Trim
+        ChipusWalMart = Uri.EscapeDataString(Uri.EscapeDataString(ChipusWalMart))
 
         ' The rows go back to an even split before loading, so an earlier one-row layout does not
         ' hide the new results.
@@ -289,7 +286,7 @@ Public Class frmMain
 
         If chkAliexpress.CheckState = CheckState.Checked Then
             SapakSearch = "https://alitems.com/g/YOUR_ALIEXPRESS_ADMITAD_ID/?subid=softtool-aliexp-" _
-                & ChipusMinus & "&ulp=https%3A%2F%2Fwww.aliexpress.com%2Faf%2F" & ChipusMinus & ".html%3FSearchText%3D" _
+                & ChipusMinus & "&ulp=https%3A%2F%2Fwww.aliexpress.com%2Faf%2F" & Uri.EscapeDataString(ChipusMinus) & ".html%3FSearchText%3D" _
                 & Chipus & "%26d%3Dy%26initiative_id%3DSB_20181223224034%26origin%3Dn%26catId%3D0%26isViewCP%3Dy%26jump%3Dafs"
             If ckbResults.CheckState = CheckState.Checked Then
                 NavigateWebURL(SapakSearch)
@@ -618,8 +615,9 @@ Public Class frmMain
             Dim objHttpRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create("http://best.toolvendor.example/progrun/dropshippertool/AdsInSoftware.txt")
             Dim objHttpResponse As System.Net.HttpWebResponse = objHttpRequest.GetResponse()
             Using objStreamReader As New System.IO.StreamReader(objHttpResponse.GetResponseStream())
-                ' Peek returns -1 at end of stream, so every line is read, including empty ones.
-                While objStreamReader.Peek >= 0
+                ' EndOfStream waits for more data where Peek may return -1 before the network stream
+                ' ends, so every line is read, including empty ones.
+                While Not objStreamReader.EndOfStream
                     sURL = objStreamReader.ReadLine()
                     lstAdsInSoftware.Items.Add(sURL)
                 End While
@@ -634,8 +632,9 @@ Public Class frmMain
             Dim sURL As String
             Dim objHttpRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create("http://best.toolvendor.example/progrun/dropshippertool/VersionNum.txt")
             Dim objHttpResponse As System.Net.HttpWebResponse = objHttpRequest.GetResponse()
-            Dim objStreamReader As New System.IO.StreamReader(objHttpResponse.GetResponseStream())
-            sURL = objStreamReader.ReadLine()
+            Using objStreamReader As New System.IO.StreamReader(objHttpResponse.GetResponseStream())
+                sURL = objStreamReader.ReadLine()
+            End Using
             ' This is a plain string compare with ProductVersion, so any difference shows the
             ' link, whichever way it goes. A failed request keeps the link hidden.
             If sURL <> lblCurrentVersion.Text Then
