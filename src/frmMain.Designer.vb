@@ -44,10 +44,10 @@ Partial Class frmMain
         Me.picAmazon = New System.Windows.Forms.PictureBox()
         Me.chkAliexpress = New System.Windows.Forms.CheckBox()
         Me.picAliExpress = New System.Windows.Forms.PictureBox()
-        Me.chkDx = New System.Windows.Forms.CheckBox()
-        Me.picDx = New System.Windows.Forms.PictureBox()
-        Me.chkGroupon = New System.Windows.Forms.CheckBox()
-        Me.picGroupon = New System.Windows.Forms.PictureBox()
+        Me.chkGearBest = New System.Windows.Forms.CheckBox()
+        Me.picGearBest = New System.Windows.Forms.PictureBox()
+        Me.chkNewFrog = New System.Windows.Forms.CheckBox()
+        Me.picNewFrog = New System.Windows.Forms.PictureBox()
         Me.chkWalmart = New System.Windows.Forms.CheckBox()
         Me.picWalmart = New System.Windows.Forms.PictureBox()
         Me.lnkCalranix = New System.Windows.Forms.LinkLabel()
@@ -63,9 +63,9 @@ Partial Class frmMain
         Me.wbrAmazon = New System.Windows.Forms.WebBrowser()
         Me.ckbResults = New System.Windows.Forms.CheckBox()
         Me.tlpVendors = New System.Windows.Forms.TableLayoutPanel()
-        Me.wbrGroupon = New System.Windows.Forms.WebBrowser()
+        Me.wbrNewFrog = New System.Windows.Forms.WebBrowser()
         Me.wbrWalmart = New System.Windows.Forms.WebBrowser()
-        Me.wbrDx = New System.Windows.Forms.WebBrowser()
+        Me.wbrGearBest = New System.Windows.Forms.WebBrowser()
         Me.wbrAliexpress = New System.Windows.Forms.WebBrowser()
         Me.wbrEbay = New System.Windows.Forms.WebBrowser()
         Me.btnLgeEbay = New System.Windows.Forms.Button()
@@ -88,8 +88,8 @@ Partial Class frmMain
         CType(Me.picEbay, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picAmazon, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picAliExpress, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.picDx, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.picGroupon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picGearBest, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picNewFrog, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picWalmart, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tlpVendors.SuspendLayout()
         CType(Me.picAds, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -373,61 +373,61 @@ Partial Class frmMain
         Me.picAliExpress.TabIndex = 323
         Me.picAliExpress.TabStop = False
         '
-        'chkDx
+        'chkGearBest
         '
-        Me.chkDx.AutoSize = True
-        Me.chkDx.BackColor = System.Drawing.Color.Transparent
-        Me.chkDx.Checked = True
-        Me.chkDx.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkDx.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.chkDx.ForeColor = System.Drawing.Color.White
-        Me.chkDx.Location = New System.Drawing.Point(3, 188)
-        Me.chkDx.Name = "chkDx"
-        Me.chkDx.Size = New System.Drawing.Size(150, 19)
-        Me.chkDx.TabIndex = 326
-        Me.chkDx.Text = "GearBest"
-        Me.chkDx.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.chkDx.UseVisualStyleBackColor = False
+        Me.chkGearBest.AutoSize = True
+        Me.chkGearBest.BackColor = System.Drawing.Color.Transparent
+        Me.chkGearBest.Checked = True
+        Me.chkGearBest.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkGearBest.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.chkGearBest.ForeColor = System.Drawing.Color.White
+        Me.chkGearBest.Location = New System.Drawing.Point(3, 188)
+        Me.chkGearBest.Name = "chkGearBest"
+        Me.chkGearBest.Size = New System.Drawing.Size(150, 19)
+        Me.chkGearBest.TabIndex = 326
+        Me.chkGearBest.Text = "GearBest"
+        Me.chkGearBest.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkGearBest.UseVisualStyleBackColor = False
         '
-        'picDx
+        'picGearBest
         '
-        Me.picDx.BackColor = System.Drawing.Color.Transparent
-        Me.picDx.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.picDx.Image = My.Resources.Resources.Gearbest
-        Me.picDx.Location = New System.Drawing.Point(3, 108)
-        Me.picDx.Name = "picDx"
-        Me.picDx.Size = New System.Drawing.Size(150, 74)
-        Me.picDx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.picDx.TabIndex = 325
-        Me.picDx.TabStop = False
+        Me.picGearBest.BackColor = System.Drawing.Color.Transparent
+        Me.picGearBest.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.picGearBest.Image = My.Resources.Resources.Gearbest
+        Me.picGearBest.Location = New System.Drawing.Point(3, 108)
+        Me.picGearBest.Name = "picGearBest"
+        Me.picGearBest.Size = New System.Drawing.Size(150, 74)
+        Me.picGearBest.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picGearBest.TabIndex = 325
+        Me.picGearBest.TabStop = False
         '
-        'chkGroupon
+        'chkNewFrog
         '
-        Me.chkGroupon.AutoSize = True
-        Me.chkGroupon.BackColor = System.Drawing.Color.Transparent
-        Me.chkGroupon.Checked = True
-        Me.chkGroupon.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkGroupon.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.chkGroupon.ForeColor = System.Drawing.Color.White
-        Me.chkGroupon.Location = New System.Drawing.Point(315, 188)
-        Me.chkGroupon.Name = "chkGroupon"
-        Me.chkGroupon.Size = New System.Drawing.Size(151, 19)
-        Me.chkGroupon.TabIndex = 332
-        Me.chkGroupon.Text = "NewFrog"
-        Me.chkGroupon.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.chkGroupon.UseVisualStyleBackColor = False
+        Me.chkNewFrog.AutoSize = True
+        Me.chkNewFrog.BackColor = System.Drawing.Color.Transparent
+        Me.chkNewFrog.Checked = True
+        Me.chkNewFrog.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkNewFrog.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.chkNewFrog.ForeColor = System.Drawing.Color.White
+        Me.chkNewFrog.Location = New System.Drawing.Point(315, 188)
+        Me.chkNewFrog.Name = "chkNewFrog"
+        Me.chkNewFrog.Size = New System.Drawing.Size(151, 19)
+        Me.chkNewFrog.TabIndex = 332
+        Me.chkNewFrog.Text = "NewFrog"
+        Me.chkNewFrog.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkNewFrog.UseVisualStyleBackColor = False
         '
-        'picGroupon
+        'picNewFrog
         '
-        Me.picGroupon.BackColor = System.Drawing.Color.Transparent
-        Me.picGroupon.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.picGroupon.Image = My.Resources.Resources.Frog
-        Me.picGroupon.Location = New System.Drawing.Point(315, 108)
-        Me.picGroupon.Name = "picGroupon"
-        Me.picGroupon.Size = New System.Drawing.Size(151, 74)
-        Me.picGroupon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.picGroupon.TabIndex = 331
-        Me.picGroupon.TabStop = False
+        Me.picNewFrog.BackColor = System.Drawing.Color.Transparent
+        Me.picNewFrog.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.picNewFrog.Image = My.Resources.Resources.Frog
+        Me.picNewFrog.Location = New System.Drawing.Point(315, 108)
+        Me.picNewFrog.Name = "picNewFrog"
+        Me.picNewFrog.Size = New System.Drawing.Size(151, 74)
+        Me.picNewFrog.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picNewFrog.TabIndex = 331
+        Me.picNewFrog.TabStop = False
         '
         'chkWalmart
         '
@@ -607,9 +607,9 @@ Partial Class frmMain
         Me.tlpVendors.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.tlpVendors.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.tlpVendors.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-        Me.tlpVendors.Controls.Add(Me.wbrGroupon, 2, 1)
+        Me.tlpVendors.Controls.Add(Me.wbrNewFrog, 2, 1)
         Me.tlpVendors.Controls.Add(Me.wbrWalmart, 1, 1)
-        Me.tlpVendors.Controls.Add(Me.wbrDx, 0, 1)
+        Me.tlpVendors.Controls.Add(Me.wbrGearBest, 0, 1)
         Me.tlpVendors.Controls.Add(Me.wbrAliexpress, 2, 0)
         Me.tlpVendors.Controls.Add(Me.wbrEbay, 0, 0)
         Me.tlpVendors.Controls.Add(Me.wbrAmazon, 1, 0)
@@ -622,15 +622,15 @@ Partial Class frmMain
         Me.tlpVendors.Size = New System.Drawing.Size(1352, 499)
         Me.tlpVendors.TabIndex = 360
         '
-        'wbrGroupon
+        'wbrNewFrog
         '
-        Me.wbrGroupon.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.wbrGroupon.Location = New System.Drawing.Point(903, 252)
-        Me.wbrGroupon.MinimumSize = New System.Drawing.Size(20, 20)
-        Me.wbrGroupon.Name = "wbrGroupon"
-        Me.wbrGroupon.ScriptErrorsSuppressed = True
-        Me.wbrGroupon.Size = New System.Drawing.Size(446, 244)
-        Me.wbrGroupon.TabIndex = 363
+        Me.wbrNewFrog.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.wbrNewFrog.Location = New System.Drawing.Point(903, 252)
+        Me.wbrNewFrog.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.wbrNewFrog.Name = "wbrNewFrog"
+        Me.wbrNewFrog.ScriptErrorsSuppressed = True
+        Me.wbrNewFrog.Size = New System.Drawing.Size(446, 244)
+        Me.wbrNewFrog.TabIndex = 363
         '
         'wbrWalmart
         '
@@ -642,15 +642,15 @@ Partial Class frmMain
         Me.wbrWalmart.Size = New System.Drawing.Size(444, 244)
         Me.wbrWalmart.TabIndex = 362
         '
-        'wbrDx
+        'wbrGearBest
         '
-        Me.wbrDx.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.wbrDx.Location = New System.Drawing.Point(3, 252)
-        Me.wbrDx.MinimumSize = New System.Drawing.Size(20, 20)
-        Me.wbrDx.Name = "wbrDx"
-        Me.wbrDx.ScriptErrorsSuppressed = True
-        Me.wbrDx.Size = New System.Drawing.Size(444, 244)
-        Me.wbrDx.TabIndex = 361
+        Me.wbrGearBest.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.wbrGearBest.Location = New System.Drawing.Point(3, 252)
+        Me.wbrGearBest.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.wbrGearBest.Name = "wbrGearBest"
+        Me.wbrGearBest.ScriptErrorsSuppressed = True
+        Me.wbrGearBest.Size = New System.Drawing.Size(444, 244)
+        Me.wbrGearBest.TabIndex = 361
         '
         'wbrAliexpress
         '
@@ -878,12 +878,12 @@ Partial Class frmMain
         Me.tlpShoppers.Controls.Add(Me.chkEbay, 0, 1)
         Me.tlpShoppers.Controls.Add(Me.chkAmazon, 1, 1)
         Me.tlpShoppers.Controls.Add(Me.chkAliexpress, 2, 1)
-        Me.tlpShoppers.Controls.Add(Me.picDx, 0, 2)
+        Me.tlpShoppers.Controls.Add(Me.picGearBest, 0, 2)
         Me.tlpShoppers.Controls.Add(Me.picWalmart, 1, 2)
-        Me.tlpShoppers.Controls.Add(Me.chkGroupon, 2, 3)
-        Me.tlpShoppers.Controls.Add(Me.picGroupon, 2, 2)
+        Me.tlpShoppers.Controls.Add(Me.chkNewFrog, 2, 3)
+        Me.tlpShoppers.Controls.Add(Me.picNewFrog, 2, 2)
         Me.tlpShoppers.Controls.Add(Me.chkWalmart, 1, 3)
-        Me.tlpShoppers.Controls.Add(Me.chkDx, 0, 3)
+        Me.tlpShoppers.Controls.Add(Me.chkGearBest, 0, 3)
         Me.tlpShoppers.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tlpShoppers.Location = New System.Drawing.Point(3, 83)
         Me.tlpShoppers.Name = "tlpShoppers"
@@ -966,8 +966,8 @@ Partial Class frmMain
         CType(Me.picEbay, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picAmazon, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picAliExpress, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.picDx, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.picGroupon, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picGearBest, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picNewFrog, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picWalmart, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tlpVendors.ResumeLayout(False)
         CType(Me.picAds, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1009,10 +1009,10 @@ Partial Class frmMain
     Friend WithEvents picAmazon As PictureBox
     Friend WithEvents chkAliexpress As CheckBox
     Friend WithEvents picAliExpress As PictureBox
-    Friend WithEvents chkDx As CheckBox
-    Friend WithEvents picDx As PictureBox
-    Friend WithEvents chkGroupon As CheckBox
-    Friend WithEvents picGroupon As PictureBox
+    Friend WithEvents chkGearBest As CheckBox
+    Friend WithEvents picGearBest As PictureBox
+    Friend WithEvents chkNewFrog As CheckBox
+    Friend WithEvents picNewFrog As PictureBox
     Friend WithEvents chkWalmart As CheckBox
     Friend WithEvents picWalmart As PictureBox
     Friend WithEvents lnkCalranix As LinkLabel
@@ -1028,9 +1028,9 @@ Partial Class frmMain
     Friend WithEvents wbrAmazon As WebBrowser
     Friend WithEvents ckbResults As CheckBox
     Friend WithEvents tlpVendors As TableLayoutPanel
-    Friend WithEvents wbrGroupon As WebBrowser
+    Friend WithEvents wbrNewFrog As WebBrowser
     Friend WithEvents wbrWalmart As WebBrowser
-    Friend WithEvents wbrDx As WebBrowser
+    Friend WithEvents wbrGearBest As WebBrowser
     Friend WithEvents wbrAliexpress As WebBrowser
     Friend WithEvents wbrEbay As WebBrowser
     Friend WithEvents btnLgeEbay As Button

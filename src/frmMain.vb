@@ -127,18 +127,18 @@ Public Class frmMain
         picAliExpress.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub picDx_Click(sender As Object, e As EventArgs) Handles picDx.Click
-        If chkDx.CheckState = CheckState.Checked Then
-            chkDx.CheckState = CheckState.Unchecked
+    Private Sub picGearBest_Click(sender As Object, e As EventArgs) Handles picGearBest.Click
+        If chkGearBest.CheckState = CheckState.Checked Then
+            chkGearBest.CheckState = CheckState.Unchecked
         Else
-            chkDx.CheckState = CheckState.Checked
+            chkGearBest.CheckState = CheckState.Checked
         End If
     End Sub
-    Private Sub picDx_MouseLeave(sender As Object, e As EventArgs) Handles picDx.MouseLeave
-        picDx.Cursor = System.Windows.Forms.Cursors.Default
+    Private Sub picGearBest_MouseLeave(sender As Object, e As EventArgs) Handles picGearBest.MouseLeave
+        picGearBest.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
-    Private Sub picDx_MouseMove(sender As Object, e As MouseEventArgs) Handles picDx.MouseMove
-        picDx.Cursor = Cursors.Hand
+    Private Sub picGearBest_MouseMove(sender As Object, e As MouseEventArgs) Handles picGearBest.MouseMove
+        picGearBest.Cursor = Cursors.Hand
     End Sub
 
     Private Sub picWalmart_Click(sender As Object, e As EventArgs) Handles picWalmart.Click
@@ -155,18 +155,18 @@ Public Class frmMain
         picWalmart.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub picGroupon_Click(sender As Object, e As EventArgs) Handles picGroupon.Click
-        If chkGroupon.CheckState = CheckState.Checked Then
-            chkGroupon.CheckState = CheckState.Unchecked
+    Private Sub picNewFrog_Click(sender As Object, e As EventArgs) Handles picNewFrog.Click
+        If chkNewFrog.CheckState = CheckState.Checked Then
+            chkNewFrog.CheckState = CheckState.Unchecked
         Else
-            chkGroupon.CheckState = CheckState.Checked
+            chkNewFrog.CheckState = CheckState.Checked
         End If
     End Sub
-    Private Sub picGroupon_MouseLeave(sender As Object, e As EventArgs) Handles picGroupon.MouseLeave
-        picGroupon.Cursor = System.Windows.Forms.Cursors.Default
+    Private Sub picNewFrog_MouseLeave(sender As Object, e As EventArgs) Handles picNewFrog.MouseLeave
+        picNewFrog.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
-    Private Sub picGroupon_MouseMove(sender As Object, e As MouseEventArgs) Handles picGroupon.MouseMove
-        picGroupon.Cursor = Cursors.Hand
+    Private Sub picNewFrog_MouseMove(sender As Object, e As MouseEventArgs) Handles picNewFrog.MouseMove
+        picNewFrog.Cursor = Cursors.Hand
     End Sub
 
 
@@ -202,7 +202,7 @@ Public Class frmMain
             Peilut += "Aliexpress" & vbNewLine
         End If
 
-        If chkDx.CheckState = CheckState.Checked Then
+        If chkGearBest.CheckState = CheckState.Checked Then
             Peilut += "GearBest" & vbNewLine
         End If
 
@@ -210,16 +210,16 @@ Public Class frmMain
             Peilut += "Walmart" & vbNewLine
         End If
 
-        If chkGroupon.CheckState = CheckState.Checked Then
+        If chkNewFrog.CheckState = CheckState.Checked Then
             Peilut += "Groupon" & vbNewLine
         End If
 
         wbrEbay.Visible = False
         wbrAmazon.Visible = False
         wbrAliexpress.Visible = False
-        wbrDx.Visible = False
+        wbrGearBest.Visible = False
         wbrWalmart.Visible = False
-        wbrGroupon.Visible = False
+        wbrNewFrog.Visible = False
 
         Chipus = txtSearch.Text
         ' Each site needs its own space encoding. "%2B" becomes '+' once the outer redirect
@@ -300,17 +300,17 @@ Public Class frmMain
             End If
         End If
 
-        If chkDx.CheckState = CheckState.Checked Then
+        If chkGearBest.CheckState = CheckState.Checked Then
             SapakSearch = "https://www.gearbest.com/" & ChipusMinus & "-_gear/?lkid=YOUR_GEARBEST_SEARCH_LINK_ID"
             If ckbResults.CheckState = CheckState.Checked Then
                 NavigateWebURL(SapakSearch)
             Else
                 txtSearch.Text = "... Now loading results from GearBest ..."
-                wbrDx.Navigate(SapakSearch, False)
-                While wbrDx.ReadyState <> WebBrowserReadyState.Complete
+                wbrGearBest.Navigate(SapakSearch, False)
+                While wbrGearBest.ReadyState <> WebBrowserReadyState.Complete
                     Application.DoEvents()
                 End While
-                wbrDx.Visible = True
+                wbrGearBest.Visible = True
             End If
         End If
 
@@ -329,9 +329,8 @@ Public Class frmMain
             End If
         End If
 
-        ' chkGroupon and wbrGroupon drive the NewFrog search shown by the checkbox text. The query
-        ' uses the same double encoding as Walmart.
-        If chkGroupon.CheckState = CheckState.Checked Then
+        ' The NewFrog query uses the same double encoding as Walmart.
+        If chkNewFrog.CheckState = CheckState.Checked Then
             SapakSearch = "https://ad.admitad.com/g/YOUR_NEWFROG_ADMITAD_ID/?subid=softtool-nfrg-" _
              & ChipusMinus & "&ulp=https%3A%2F%2Fwww.newfrog.com%2Fsearch%3Fkeyword%3D" _
               & ChipusWalMart _
@@ -341,11 +340,11 @@ Public Class frmMain
                 NavigateWebURL(SapakSearch)
             Else
                 txtSearch.Text = "... Now loading results from NewFrog ..."
-                wbrGroupon.Navigate(SapakSearch, False)
-                While wbrGroupon.ReadyState <> WebBrowserReadyState.Complete
+                wbrNewFrog.Navigate(SapakSearch, False)
+                While wbrNewFrog.ReadyState <> WebBrowserReadyState.Complete
                     Application.DoEvents()
                 End While
-                wbrGroupon.Visible = True
+                wbrNewFrog.Visible = True
             End If
         End If
 
@@ -357,9 +356,9 @@ Public Class frmMain
           chkAmazon.CheckState = CheckState.Unchecked And _
           chkAliexpress.CheckState = CheckState.Unchecked Then
             TavlaShura2()
-        ElseIf chkDx.CheckState = CheckState.Unchecked And _
+        ElseIf chkGearBest.CheckState = CheckState.Unchecked And _
           chkWalmart.CheckState = CheckState.Unchecked And _
-          chkGroupon.CheckState = CheckState.Unchecked Then
+          chkNewFrog.CheckState = CheckState.Unchecked Then
             TavlaShura1()
         Else
             TavlaMechdal()
@@ -586,8 +585,8 @@ Public Class frmMain
             Application.DoEvents()
         End While
 
-        wbrDx.Navigate("https://www.gearbest.com/?lkid=YOUR_GEARBEST_HOME_LINK_ID", False)
-        While wbrDx.ReadyState <> WebBrowserReadyState.Complete
+        wbrGearBest.Navigate("https://www.gearbest.com/?lkid=YOUR_GEARBEST_HOME_LINK_ID", False)
+        While wbrGearBest.ReadyState <> WebBrowserReadyState.Complete
             Application.DoEvents()
         End While
 
@@ -596,9 +595,9 @@ Public Class frmMain
             Application.DoEvents()
         End While
 
-        wbrGroupon.Navigate("https://ad.admitad.com/g/YOUR_NEWFROG_ADMITAD_ID/?subid=softtool-nfrg-main" _
+        wbrNewFrog.Navigate("https://ad.admitad.com/g/YOUR_NEWFROG_ADMITAD_ID/?subid=softtool-nfrg-main" _
              & "&ulp=https%3A%2F%2Fwww.newfrog.com%2F", False)
-        While wbrGroupon.ReadyState <> WebBrowserReadyState.Complete
+        While wbrNewFrog.ReadyState <> WebBrowserReadyState.Complete
             Application.DoEvents()
         End While
     End Sub

@@ -11,7 +11,7 @@ Public Class MakerServerTests
         Using site As New MakerSite(), form = OpenForm()
             Assert.Empty(Start(form))
             Assert.Equal({"None"}.Concat(site.Lines(Ads)), form.lstAdsInSoftware.Items.Cast(Of String)())
-            For Each pane In {form.wbrEbay, form.wbrAmazon, form.wbrAliexpress, form.wbrDx, form.wbrWalmart, form.wbrGroupon, form.wbrJustForFeedBanner}
+            For Each pane In {form.wbrEbay, form.wbrAmazon, form.wbrAliexpress, form.wbrGearBest, form.wbrWalmart, form.wbrNewFrog, form.wbrJustForFeedBanner}
                 Assert.Equal(WebBrowserReadyState.Complete, pane.ReadyState)
             Next
             Assert.False(form.lnkNewVersion.Visible)

@@ -2,7 +2,7 @@ Public Class SearchTests
 
     Private Shared Function Panes(form As DropShiperTool.frmMain) As (Check As CheckBox, Pane As WebBrowser)()
         Return {(form.chkEbay, form.wbrEbay), (form.chkAmazon, form.wbrAmazon), (form.chkAliexpress, form.wbrAliexpress),
-                (form.chkDx, form.wbrDx), (form.chkWalmart, form.wbrWalmart), (form.chkGroupon, form.wbrGroupon)}
+                (form.chkGearBest, form.wbrGearBest), (form.chkWalmart, form.wbrWalmart), (form.chkNewFrog, form.wbrNewFrog)}
     End Function
 
     <Fact>

@@ -74,7 +74,7 @@ Public Class StartAndCalculatorTests
     Public Sub ClickingAShopLogoTogglesItsCheckBox()
         Using form = OpenMenu()
             Dim pairs = {(form.picEbay, form.chkEbay), (form.picAmazon, form.chkAmazon), (form.picAliExpress, form.chkAliexpress),
-                         (form.picDx, form.chkDx), (form.picWalmart, form.chkWalmart), (form.picGroupon, form.chkGroupon)}
+                         (form.picGearBest, form.chkGearBest), (form.picWalmart, form.chkWalmart), (form.picNewFrog, form.chkNewFrog)}
             For Each pair In pairs
                 Dim before = pair.Item2.Checked
                 Click(pair.Item1)

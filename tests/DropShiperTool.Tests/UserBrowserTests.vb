@@ -7,10 +7,10 @@ Public Class UserBrowserTests
             Assert.False(form.tlpVendors.Visible)
             Assert.True(form.wbrJustForFeedBanner.Visible)
             Dim loads = 0
-            For Each pane In {form.wbrEbay, form.wbrAmazon, form.wbrAliexpress, form.wbrDx, form.wbrWalmart, form.wbrGroupon}
+            For Each pane In {form.wbrEbay, form.wbrAmazon, form.wbrAliexpress, form.wbrGearBest, form.wbrWalmart, form.wbrNewFrog}
                 AddHandler pane.Navigating, Sub(s, e) loads += 1
             Next
-            For Each box In {form.chkAmazon, form.chkAliexpress, form.chkDx, form.chkGroupon}
+            For Each box In {form.chkAmazon, form.chkAliexpress, form.chkGearBest, form.chkNewFrog}
                 box.Checked = False
             Next
             form.chkEbay.Checked = True
