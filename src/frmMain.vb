@@ -11,9 +11,9 @@ Public Class frmMain
         If e.KeyCode = Keys.Enter Then ChashevRevach()
     End Sub
     Private Sub txtVendor_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendor.KeyPress
-        ' Only digits, '.', Enter and Backspace (Chr(8)) get through, so a minus sign cannot be
+        ' Only digits, '.', Enter and Backspace get through, so a minus sign cannot be
         ' typed. The same filter is repeated for the other two price boxes.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = Chr(8))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = ChrW(Keys.Back))
     End Sub
 
     Private Sub txtDropshipper_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDropshipper.TextChanged
@@ -26,7 +26,7 @@ Public Class frmMain
         If e.KeyCode = Keys.Enter Then ChashevRevach()
     End Sub
     Private Sub txtDropshipper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDropshipper.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = Chr(8))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = ChrW(Keys.Back))
     End Sub
 
     Private Sub txtFees_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFees.TextChanged
@@ -39,7 +39,7 @@ Public Class frmMain
         If e.KeyCode = Keys.Enter Then ChashevRevach()
     End Sub
     Private Sub txtFees_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFees.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = Chr(8))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Enter) Or e.KeyChar = ChrW(Keys.Back))
     End Sub
     ''' <summary>
     ''' Profit is the selling price minus the fee share of that price minus the supplier price. The
@@ -439,15 +439,13 @@ Public Class frmMain
         Peilut += "End: " & Now() & vbNewLine
         Peilut += "************************************"
         CalranixContact()
-        Dim msgBoxText As String
-        msgBoxText = ""
+        Dim msgBoxText As String = ""
         msgBoxText &= "Thank you for using Drop Shipper Tool Software" & vbNewLine
         msgBoxText &= "Please tell others" & vbNewLine
         msgBoxText &= vbNewLine
         msgBoxText &= "Calranix Softwares" & vbNewLine
         msgBoxText &= "http://best.toolvendor.example/dropshippertool" & vbNewLine
         msgBoxText &= "info@toolvendor.example" & vbNewLine
-        msgBoxText &= ""
         MsgBox(msgBoxText, vbInformation, "Exit")
         End
     End Sub
@@ -464,10 +462,9 @@ Public Class frmMain
 
         Me.Cursor = Cursors.WaitCursor
         Dim Medina, Sikum As String
-        Dim Software As String = System.Windows.Forms.Application.ProductVersion
         Medina = System.Globalization.CultureInfo.CurrentCulture.ToString()
         Sikum = "Software= Free Drop Shipper Tool Software" & vbNewLine &
-            "Girsa= " & Software & vbNewLine &
+            "Girsa= " & Application.ProductVersion & vbNewLine &
             "Sug  = Free" & vbNewLine &
             "Medina= " & Medina & vbNewLine &
             "Sikum: " & Peilut
@@ -520,12 +517,11 @@ Public Class frmMain
         lstAdsInSoftware.Items.Clear()
         ' HatzegAds adds 4 before reading, so -3 makes the first ad start at index 1, just past
         ' the "None" entry at index 0.
-        AdsMone = (-3)
+        AdsMone = -3
         lblAdText1.Text = ""
         lblAdText2.Text = ""
         lblAdText3.Text = ""
-        Dim Software As String = System.Windows.Forms.Application.ProductVersion
-        lblCurrentVersion.Text = Software
+        lblCurrentVersion.Text = Application.ProductVersion
     End Sub
     ''' <summary>
     ''' Runs from the start button. The ad list is loaded only once, and each vendor home page, the
@@ -607,8 +603,7 @@ Public Class frmMain
     ''' line, target address, image address. This matches the offsets in HatzegAds.
     ''' </summary>
     Private Sub LoadAdsInSoftware()
-        Dim sURL As String = "None"
-        lstAdsInSoftware.Items.Add(sURL)
+        lstAdsInSoftware.Items.Add("None")
 
         Try
             Dim objHttpRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create("http://best.toolvendor.example/progrun/dropshippertool/AdsInSoftware.txt")
@@ -617,8 +612,7 @@ Public Class frmMain
                 ' EndOfStream waits for more data where Peek may return -1 before the network stream
                 ' ends, so every line is read, including empty ones.
                 While Not objStreamReader.EndOfStream
-                    sURL = objStreamReader.ReadLine()
-                    lstAdsInSoftware.Items.Add(sURL)
+                    lstAdsInSoftware.Items.Add(objStreamReader.ReadLine())
                 End While
             End Using
         Catch ex As Exception
@@ -628,15 +622,15 @@ Public Class frmMain
 
     Private Sub CheckVersionUpdate()
         Try
-            Dim sURL As String
+            Dim sVersion As String
             Dim objHttpRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create("http://best.toolvendor.example/progrun/dropshippertool/VersionNum.txt")
             Dim objHttpResponse As System.Net.HttpWebResponse = objHttpRequest.GetResponse()
             Using objStreamReader As New System.IO.StreamReader(objHttpResponse.GetResponseStream())
-                sURL = objStreamReader.ReadLine()
+                sVersion = objStreamReader.ReadLine()
             End Using
             ' This is a plain string compare with ProductVersion, so any difference shows the
             ' link, whichever way it goes. A failed request keeps the link hidden.
-            If sURL <> lblCurrentVersion.Text Then
+            If sVersion <> lblCurrentVersion.Text Then
                 lnkNewVersion.Visible = True
             End If
 
@@ -656,7 +650,6 @@ Public Class frmMain
 #End Region
 
 #Region "Ads"
-    Dim Mone As Integer
     Dim AdsMone As Integer
     Dim AdsForward As String = ""
     Dim Peilut As String = ""
@@ -711,7 +704,7 @@ Public Class frmMain
 #Region "Row Style"
     Dim Shura As Integer = 1
     ''' <summary>
-    ''' Shura cycles 2, 3, 1 and maps to case 1, 2, 0. Percent rows make 190/10 a 95%/5% split.
+    ''' Shura cycles 2, 3, 1. Percent rows make 190/10 a 95%/5% split.
     ''' Starting at 1, the first click enlarges the top row, the second the bottom, and the third
     ''' restores 50/50.
     ''' </summary>
@@ -719,14 +712,14 @@ Public Class frmMain
         With tlpVendors.RowStyles
             Shura += 1
             If Shura = 4 Then Shura = 1
-            Select Case Shura - 1
-                Case 0
+            Select Case Shura
+                Case 1
                     .Item(0).Height = 50
                     .Item(1).Height = 50
-                Case 1
+                Case 2
                     .Item(0).Height = 190
                     .Item(1).Height = 10
-                Case 2
+                Case 3
                     .Item(0).Height = 10
                     .Item(1).Height = 190
             End Select
